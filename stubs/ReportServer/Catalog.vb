@@ -10,6 +10,7 @@ Public Class Item
     Public DataSourceDefinition As XElement
     Public Policies As List(Of XElement)
     Public ExecutionDate As Date?
+    Public ReadOnly ParameterChanges As New Dictionary(Of String, XElement)
 End Class
 
 Partial Public Class ReportServer
