@@ -11,6 +11,18 @@ Public Class Item
     Public Policies As List(Of XElement)
     Public ExecutionDate As Date?
     Public ReadOnly ParameterChanges As New Dictionary(Of String, XElement)
+    Public ExecutionSetting As String = "Live"
+    Public ExecutionSchedule, CacheExpiration, HistorySchedule As XElement
+    Public Cached As Boolean
+    Public EnableManualSnapshots As Boolean = True, KeepExecutionSnapshots As Boolean, HistoryUsesSystemLimit As Boolean = True
+    Public HistoryLimit As Integer = -1
+    Public ReadOnly History As New List(Of HistorySnapshot)
+End Class
+
+Public Class HistorySnapshot
+    Public ID As String = Guid.NewGuid().ToString()
+    Public Created As Date = Now
+    Public Size As Integer
 End Class
 
 Partial Public Class ReportServer
