@@ -17,6 +17,8 @@ Public Class Item
     Public EnableManualSnapshots As Boolean = True, KeepExecutionSnapshots As Boolean, HistoryUsesSystemLimit As Boolean = True
     Public HistoryLimit As Integer = -1
     Public ReadOnly History As New List(Of HistorySnapshot)
+    Public ReadOnly ModelItemPolicies As New Dictionary(Of String, List(Of XElement))
+    Public ReadOnly DrillthroughReports As New Dictionary(Of String, XElement)
 End Class
 
 Public Class HistorySnapshot
