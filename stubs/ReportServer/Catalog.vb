@@ -1,4 +1,4 @@
-' The stand-in's catalog: folders and items kept in memory by path, and the catalog operations.
+' Stand-in report server (not a report server): the catalog, folders and items kept in memory by path, and the catalog operations.
 Public Class Item
     Public ID As String = Guid.NewGuid().ToString()
     Public Path, TypeName, CreatedBy, ModifiedBy, Link As String

@@ -1,4 +1,4 @@
-' Shared data sources, an item's data sources, test connections and query preparation. The
+' Stand-in report server (not a report server): shared data sources, an item's data sources, test connections and query preparation. The
 ' stand-in opens no connection: it judges a definition by what the definition holds.
 Partial Public Class ReportServer
     Public Function CreateDataSource(request As XElement) As Object

@@ -1,4 +1,4 @@
-' The stand-in's extensions: names only. It renders, delivers and queries nothing with them.
+' Stand-in report server (not a report server): its extensions, names only. It renders, delivers and queries nothing with them.
 Partial Public Class ReportServer
     ' Type, name, localized name.
     Private Shared ReadOnly Extensions As String()() = {

@@ -1,4 +1,4 @@
-' Report models. The stand-in reads no database schema: a model's entities, fields and
+' Stand-in report server (not a report server): report models. The stand-in reads no database schema: a model's entities, fields and
 ' perspectives come from its definition, a model document whose EntityFolder, FieldFolder,
 ' Entity, Attribute and Role elements carry an ID attribute and a Name.
 Partial Public Class ReportServer

@@ -1,4 +1,4 @@
-' Report parameters, read from the ReportParameters of a report's definition.
+' Stand-in report server (not a report server): report parameters, read from the ReportParameters of a report's definition.
 Partial Public Class ReportServer
     ' The parameters a report (or the report a linked report points at) declares, as ItemParameter
     ' elements, with what SetItemParameters changed applied.
@@ -35,6 +35,16 @@ Partial Public Class ReportServer
             result.Add(parameter)
         Next
         Return result
+    End Function
+
+    ' For the parameter values given to an item: whether a declared parameter with no default gets
+    ' no value, and whether a value names a parameter the item does not declare.
+    Private Function ParameterGaps(path As String, parameters As XElement) As Boolean()
+        Dim report = Lookup(path)
+        Dim declared = If(report Is Nothing, New List(Of XElement), DeclaredParameters(report))
+        Dim given = If(parameters Is Nothing, New List(Of String), parameters.Elements().Select(Function(p) If(Str(p, "Name"), Str(p, "ParameterName"))).ToList())
+        Return {declared.Any(Function(p) Not given.Contains(Str(p, "Name")) AndAlso Not List(p, "DefaultValues").Any() AndAlso Not Bool(p, "Nullable")),
+                given.Any(Function(n) Not declared.Any(Function(p) Str(p, "Name") = n))}
     End Function
 
     Public Function GetItemParameters(request As XElement) As Object

@@ -1,4 +1,4 @@
-' Starts the stand-in report server (see ReportServer.vb) on the URL given as the only argument,
+' Stand-in report server (not a report server): starts it (see ReportServer.vb) on the URL given as the only argument,
 ' for example http://127.0.0.1:8080/ReportServer/ReportService2010.asmx, and serves until killed.
 Module Program
     Sub Main(args As String())

@@ -1,4 +1,4 @@
-' Shared schedules, execution and cache options, cache refresh plans, report history, events and
+' Stand-in report server (not a report server): shared schedules, execution and cache options, cache refresh plans, report history, events and
 ' jobs. The stand-in runs no schedule and renders nothing: it keeps the settings, and FireEvent
 ' marks what matches as run and lists a job for it.
 Public Class SharedSchedule
@@ -177,11 +177,9 @@ Partial Public Class ReportServer
 
     Private Function PlanState(plan As CacheRefreshPlan) As XElement
         Dim target = Lookup(plan.ItemPath)
-        Dim declared = If(target Is Nothing, New List(Of XElement), DeclaredParameters(target))
-        Dim given = GivenNames(plan.Parameters).ToList()
+        Dim gaps = ParameterGaps(plan.ItemPath, plan.Parameters)
         Return E("State", E("CachingNotEnabledOnItem", target Is Nothing OrElse Not target.Cached), E("InvalidParameterValue", False),
-            E("MissingParameterValue", declared.Any(Function(p) Not given.Contains(Str(p, "Name")) AndAlso Not List(p, "DefaultValues").Any() AndAlso Not Bool(p, "Nullable"))),
-            E("UnknownItemParameter", given.Any(Function(n) Not declared.Any(Function(p) Str(p, "Name") = n))))
+            E("MissingParameterValue", gaps(0)), E("UnknownItemParameter", gaps(1)))
     End Function
 
     Public Function GetCacheRefreshPlanProperties(request As XElement) As Object

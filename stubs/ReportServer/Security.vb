@@ -1,4 +1,4 @@
-' Roles, tasks and policies of the stand-in. A policy grants the roles it names to the user it
+' Stand-in report server (not a report server): roles, tasks and policies. A policy grants the roles it names to the user it
 ' names; permissions are the names of the tasks of those roles for the current user.
 Public Class Role
     Public Name, Description As String

@@ -1,4 +1,4 @@
-' Server-wide settings and information of the stand-in.
+' Stand-in report server (not a report server): server-wide settings and information, sessions.
 Partial Public Class ReportServer
     Private ReadOnly SystemProperties As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
         {"SiteName", "Report Server"}, {"SystemSnapshotLimit", "-1"}, {"SystemReportTimeout", "1800"}, {"EnableMyReports", "False"},

@@ -1,4 +1,4 @@
-' Subscriptions and data-driven subscriptions, kept in memory. The stand-in delivers nothing:
+' Stand-in report server (not a report server): subscriptions and data-driven subscriptions, kept in memory. The stand-in delivers nothing:
 ' FireEvent only marks a matching subscription as run and lists a job for it.
 Public Class Subscription
     Public ID As String = Guid.NewGuid().ToString()
@@ -59,20 +59,11 @@ Partial Public Class ReportServer
         Return Take(FindSubscription(Str(request, "DataDrivenSubscriptionID")), request)
     End Function
 
-    ' The names a Parameters array gives values for, by value or by field reference.
-    Private Shared Function GivenNames(parameters As XElement) As IEnumerable(Of String)
-        If parameters Is Nothing Then Return Enumerable.Empty(Of String)()
-        Return parameters.Elements().Select(Function(p) If(Str(p, "Name"), Str(p, "ParameterName")))
-    End Function
-
     Private Function Active(s As Subscription) As XElement
-        Dim report = Lookup(s.Path)
-        Dim declared = If(report Is Nothing, New List(Of XElement), DeclaredParameters(report))
-        Dim given = GivenNames(s.Parameters).ToList()
+        Dim gaps = ParameterGaps(s.Path, s.Parameters)
         Dim extension = Str(If(s.Settings, E("None")), "Extension")
         Return E("Active", E("DeliveryExtensionRemoved", Not Extensions.Any(Function(x) x(0) = "Delivery" AndAlso x(1) = extension)),
-            E("MissingParameterValue", declared.Any(Function(p) Not given.Contains(Str(p, "Name")) AndAlso Not List(p, "DefaultValues").Any() AndAlso Not Bool(p, "Nullable"))),
-            E("UnknownReportParameter", given.Any(Function(n) Not declared.Any(Function(p) Str(p, "Name") = n))))
+            E("MissingParameterValue", gaps(0)), E("UnknownReportParameter", gaps(1)))
     End Function
 
     Public Function GetSubscriptionProperties(request As XElement) As Object
