@@ -50,14 +50,51 @@ Public Class CatalogTests
         Folder("Source")
         Folder("Target")
         Folder("Inner", "/Source")
-        Publish("Report", "Orders", "/Source/Inner")
-        Client.MoveItem(Nothing, "/Source/Inner", "/Target/Moved")
-        Assert.Equal({"/Target/Moved", "/Target/Moved/Orders"}, Children("/Target", True))
+        Folder("Deeper", "/Source/Inner")
+        Publish("Report", "Orders", "/Source/Inner/Deeper")
+        Client.MoveItem(Nothing, "/Source/Inner", "/Target/Relocated")
+        Assert.Equal({"/Target/Relocated", "/Target/Relocated/Deeper", "/Target/Relocated/Deeper/Orders"}, Children("/Target", True))
         Assert.Empty(Children("/Source"))
 
-        Client.DeleteItem(Nothing, "/Target/Moved")
+        Client.DeleteItem(Nothing, "/Target/Relocated")
         Assert.Empty(Children("/Target"))
         Assert.Contains("root", Fault(Sub() Client.DeleteItem(Nothing, "/")))
+    End Sub
+
+    <Fact>
+    Public Sub WhatRefersToAMovedFolderFollowsItAndDeleteDropsItsSubscriptions()
+        Folder("Sales")
+        Folder("Archive")
+        Publish("DataSet", "Customers", "/Sales")
+        Publish("Report", "Orders", "/Sales")
+        Client.SetItemReferences(Nothing, "/Sales/Orders", {New ItemReference With {.Name = "ds1", .Reference = "/Sales/Customers"}})
+        Client.CreateLinkedItem(Nothing, "MyOrders", "/", "/Sales/Orders", Nothing)
+        Dim mail As New ExtensionSettings With {.Extension = "Report Server Email", .ParameterValues = {New ParameterValue With {.Name = "TO", .Value = "ann@example.org"}}}
+        Dim subscription As String = Nothing, plan As String = Nothing
+        Client.CreateSubscription(Nothing, "/Sales/Orders", mail, "mail", "TimedSubscription", "nightly", Nothing, subscription)
+        Client.CreateCacheRefreshPlan(Nothing, "/Sales/Orders", "refresh", "TimedSubscription", "nightly", Nothing, plan)
+        Client.MoveItem(Nothing, "/Sales", "/Archive/Sales2025")
+
+        Dim subscriptions As Subscription() = Nothing, plans As CacheRefreshPlan() = Nothing, link As String = Nothing
+        Dim references As ItemReferenceData() = Nothing, dependents As CatalogItem() = Nothing
+        Client.ListSubscriptions(Nothing, "/Archive/Sales2025/Orders", subscriptions)
+        Assert.Equal(subscription & " /Archive/Sales2025/Orders", subscriptions.Single().SubscriptionID & " " & subscriptions.Single().Path)
+        Client.ListCacheRefreshPlans(Nothing, "/Archive/Sales2025/Orders", plans)
+        Assert.Equal(plan & " /Archive/Sales2025/Orders", plans.Single().CacheRefreshPlanID & " " & plans.Single().ItemPath)
+        Client.GetItemLink(Nothing, "/MyOrders", link)
+        Assert.Equal("/Archive/Sales2025/Orders", link)
+        Client.GetItemReferences(Nothing, "/Archive/Sales2025/Orders", Nothing, references)
+        Assert.Equal("/Archive/Sales2025/Customers DataSet", references.Single().Reference & " " & references.Single().ReferenceType)
+        Client.ListDependentItems(Nothing, "/Archive/Sales2025/Customers", dependents)
+        Assert.Equal({"/Archive/Sales2025/Orders"}, dependents.Select(Function(i) i.Path))
+
+        Client.DeleteItem(Nothing, "/Archive/Sales2025")
+        Client.ListSubscriptions(Nothing, "/", subscriptions)
+        Assert.Empty(subscriptions)
+        Client.FireEvent(Nothing, "TimedSubscription", "nightly", Nothing)
+        Dim jobs As Job() = Nothing
+        Client.ListJobs(Nothing, jobs)
+        Assert.Empty(jobs)
     End Sub
 
     <Fact>
@@ -116,7 +153,7 @@ Public Class CatalogTests
         Assert.Contains("cannot be found", Fault(Sub() Client.GetItemDefinition(Nothing, "/Sales/Nothing", definition)))
         Assert.Contains("cannot be found", Fault(Sub() Client.MoveItem(Nothing, "/Nothing", "/Elsewhere")))
         Assert.Contains("already exists", Fault(Sub() Client.MoveItem(Nothing, "/Sales", "/Sales")))
-        Assert.Contains("cannot be found", Fault(Sub() Client.MoveItem(Nothing, "/Sales", "/Sales/Inside")))
+        Assert.Contains("cannot be moved below itself", Fault(Sub() Client.MoveItem(Nothing, "/Sales", "/Sales/Inside")))
     End Sub
 
     <Fact>

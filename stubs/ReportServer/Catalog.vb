@@ -198,15 +198,39 @@ Partial Public Class ReportServer
         Dim target = Str(request, "Target")
         If source.Path = "/" Then Throw New SoapFault("The root folder cannot be moved.")
         If String.IsNullOrEmpty(target) OrElse Lookup(target) IsNot Nothing Then Throw New SoapFault("An item '" & target & "' already exists.")
+        If IsBelow(target, source.Path) Then Throw New SoapFault("The item '" & source.Path & "' cannot be moved below itself.")
         Dim folder = Lookup(ParentOf(target))
-        If folder Is Nothing OrElse folder.TypeName <> "Folder" OrElse folder Is source OrElse IsBelow(folder.Path, source.Path) Then Throw New SoapFault("The target folder '" & ParentOf(target) & "' cannot be found.")
-        For Each moved In Items.Values.Where(Function(i) i Is source OrElse IsBelow(i.Path, source.Path)).ToList()
+        If folder Is Nothing OrElse folder.TypeName <> "Folder" Then Throw New SoapFault("The target folder '" & ParentOf(target) & "' cannot be found.")
+        Dim old = source.Path
+        For Each moved In Items.Values.Where(Function(i) i Is source OrElse IsBelow(i.Path, old)).ToList()
             Items.Remove(moved.Path)
-            moved.Path = target & moved.Path.Substring(source.Path.Length)
+            moved.Path = Rebased(moved.Path, old, target)
             Items(moved.Path) = moved
+        Next
+        For Each kept In Items.Values
+            kept.Link = Rebased(kept.Link, old, target)
+            For Each name In kept.References.Keys.ToList()
+                kept.References(name) = Rebased(kept.References(name), old, target)
+            Next
+        Next
+        For Each s In Subscriptions
+            s.Path = Rebased(s.Path, old, target)
+        Next
+        For Each p In Plans
+            p.ItemPath = Rebased(p.ItemPath, old, target)
+        Next
+        For Each reference In Items.Values.SelectMany(Function(i) i.DataSources).Concat(Subscriptions.Where(Function(s) s.Plan IsNot Nothing).Select(Function(s) s.Plan)).
+                SelectMany(Function(x) x.Descendants()).Where(Function(x) x.Name.LocalName = "Reference" AndAlso x.Parent.Name.LocalName = "DataSourceReference").ToList()
+            reference.Value = Rebased(reference.Value, old, target)
         Next
         Touch(source)
         Return Nothing
+    End Function
+
+    ' A kept path after a move from old to target: rewritten when it names the moved item or lies below it.
+    Private Shared Function Rebased(path As String, old As String, target As String) As String
+        If path Is Nothing OrElse Not (String.Equals(path, old, StringComparison.OrdinalIgnoreCase) OrElse IsBelow(path, old)) Then Return path
+        Return target & path.Substring(old.Length)
     End Function
 
     Public Function DeleteItem(request As XElement) As Object
@@ -215,6 +239,8 @@ Partial Public Class ReportServer
         For Each gone In Items.Values.Where(Function(i) i Is found OrElse IsBelow(i.Path, found.Path)).ToList()
             Items.Remove(gone.Path)
         Next
+        Subscriptions.RemoveAll(Function(s) Lookup(s.Path) Is Nothing)
+        Plans.RemoveAll(Function(p) Lookup(p.ItemPath) Is Nothing)
         Return Nothing
     End Function
 
