@@ -43,6 +43,8 @@ Public Class CatalogTests
         Dim found As CatalogItem() = Nothing
         Client.FindItems(Nothing, "/", BooleanOperatorEnum.And, Nothing, {New SearchCondition With {.Name = "Name", .Condition = ConditionEnum.Contains, .Values = {"ORD"}}}, found)
         Assert.Equal({"/Sales/Europe/Orders"}, found.Select(Function(i) i.Path))
+        Client.FindItems(Nothing, "/Sales", BooleanOperatorEnum.And, {New [Property] With {.Name = "Recursive", .Value = "False"}}, {New SearchCondition With {.Name = "Name", .Condition = ConditionEnum.Contains, .Values = {"o"}}}, found)
+        Assert.Equal({"/Sales/Europe", "/Sales/Logo"}, found.Select(Function(i) i.Path))
     End Sub
 
     <Fact>

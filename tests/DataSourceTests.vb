@@ -21,9 +21,11 @@ Public Class DataSourceTests
         Assert.True(definition.Enabled)
 
         definition.ConnectString = "Data Source=other"
+        definition.Password = "secret"
         Client.SetDataSourceContents(Nothing, "/Sales", definition)
         Client.GetDataSourceContents(Nothing, "/Sales", definition)
         Assert.Equal("Data Source=other", definition.ConnectString)
+        Assert.Null(definition.Password)
         Assert.Equal(CredentialRetrievalEnum.Prompt, definition.CredentialRetrieval)
         Publish("Report", "Orders", "/")
         Assert.Contains("not a DataSource", Fault(Sub() Client.GetDataSourceContents(Nothing, "/Orders", definition)))
@@ -62,16 +64,18 @@ Public Class DataSourceTests
 
     <Fact>
     Public Sub PreparesAQuery()
-        Dim dataSet As New DataSetDefinition With {.Name = "Orders", .Query = New QueryDefinition With {.CommandText = "SELECT id, total AS amount FROM orders WHERE region = @region AND year = @year OR region2 = @region"}}
+        SharedSource("Sales")
+        Dim dataSet As New DataSetDefinition With {.Name = "Orders", .Query = New QueryDefinition With {.CommandText = "SELECT id, COALESCE(nick, name) AS label, total AS amount FROM orders WHERE region = @region AND year = @year OR region2 = @region"}}
         Dim settings As DataSetDefinition = Nothing, changed As Boolean, names As String() = Nothing
         Client.PrepareQuery(Nothing, New DataSource With {.Name = "main", .Item = New DataSourceReference With {.Reference = "/Sales"}}, dataSet, settings, changed, names)
         Assert.True(changed)
-        Assert.Equal({"id id", "total amount"}, settings.Fields.Select(Function(f) f.Name & " " & f.Alias))
+        Assert.Equal({"id id", "COALESCE(nick, name) label", "total amount"}, settings.Fields.Select(Function(f) f.Name & " " & f.Alias))
         Assert.Equal({"@region", "@year"}, names)
         Assert.Equal("Orders", settings.Name)
 
         Client.PrepareQuery(Nothing, Nothing, settings, settings, changed, names)
         Assert.False(changed)
+        Assert.Contains("cannot be found", Fault(Sub() Client.PrepareQuery(Nothing, New DataSource With {.Name = "main", .Item = New DataSourceReference With {.Reference = "/Gone"}}, dataSet, settings, changed, names)))
     End Sub
 
     <Fact>

@@ -62,11 +62,11 @@ Public Class ScheduleTests
         Client.GetCacheOptions(Nothing, "/Orders", cached, expiration)
         Assert.False(cached)
         Dim id As String = Nothing
-        Client.CreateCacheRefreshPlan(Nothing, "/Orders", "nightly", "TimedSubscription", "<schedule/>", {New ParameterValue With {.Name = "Year", .Value = "2026"}}, id)
+        Client.CreateCacheRefreshPlan(Nothing, "/Orders", "nightly", "TimedSubscription", "<schedule/>", {New ParameterValue With {.Name = "Year", .Value = "2026"}, New ParameterValue With {.Name = "Region", .Value = "East"}}, id)
         Dim description As String = Nothing, status As String = Nothing, state As CacheRefreshPlanState = Nothing, eventType As String = Nothing, matchData As String = Nothing, parameters As ParameterValue() = Nothing
         Client.GetCacheRefreshPlanProperties(Nothing, id, description, status, state, eventType, matchData, parameters)
         Assert.True(state.CachingNotEnabledOnItem)
-        Assert.True(state.UnknownItemParameter)
+        Assert.True(state.UnknownItemParameter And state.InvalidParameterValue)
 
         Client.SetCacheOptions(Nothing, "/Orders", True, New TimeExpiration With {.Minutes = 30})
         Client.GetCacheOptions(Nothing, "/Orders", cached, expiration)
@@ -74,7 +74,7 @@ Public Class ScheduleTests
         Client.SetCacheRefreshPlanProperties(Nothing, id, "hourly", "TimedSubscription", "<schedule/>", {New ParameterValue With {.Name = "Region", .Value = "North"}})
         Client.GetCacheRefreshPlanProperties(Nothing, id, description, status, state, eventType, matchData, parameters)
         Assert.Equal("hourly", description)
-        Assert.False(state.CachingNotEnabledOnItem Or state.UnknownItemParameter Or state.MissingParameterValue)
+        Assert.False(state.CachingNotEnabledOnItem Or state.UnknownItemParameter Or state.MissingParameterValue Or state.InvalidParameterValue)
         Client.FlushCache(Nothing, "/Orders")
 
         Dim plans As CacheRefreshPlan() = Nothing

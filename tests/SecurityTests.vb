@@ -35,6 +35,8 @@ Public Class SecurityTests
         Folder("Sales")
         Publish("Report", "Orders", "/Sales")
         Dim permissions As String() = Nothing, policies As Policy() = Nothing, inherited As Boolean
+        Client.GetPolicies(Nothing, "/", policies, inherited)
+        Assert.False(inherited)
         Client.GetPermissions(Nothing, "/Sales/Orders", permissions)
         Assert.Contains("Manage reports", permissions)
 

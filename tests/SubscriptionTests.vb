@@ -19,12 +19,12 @@ Public Class SubscriptionTests
         Assert.Equal("ann@example.org", DirectCast(settings.ParameterValues.Single(), ParameterValue).Value)
         Assert.Equal("New Subscription", status)
         Assert.Equal("South", parameters.Single().Value)
-        Assert.False(active.UnknownReportParameter Or active.MissingParameterValue Or active.DeliveryExtensionRemoved)
+        Assert.False(active.UnknownReportParameter Or active.MissingParameterValue Or active.DeliveryExtensionRemoved Or active.InvalidParameterValue)
 
-        Client.SetSubscriptionProperties(Nothing, id, Mail, "weekly mail", "TimedSubscription", Nothing, {New ParameterValue With {.Name = "Country", .Value = "x"}})
+        Client.SetSubscriptionProperties(Nothing, id, Mail, "weekly mail", "TimedSubscription", Nothing, {New ParameterValue With {.Name = "Country", .Value = "x"}, New ParameterValue With {.Name = "Region", .Value = "East"}})
         Client.GetSubscriptionProperties(Nothing, id, owner, settings, description, active, status, eventType, matchData, parameters)
         Assert.Equal("weekly mail", description)
-        Assert.True(active.UnknownReportParameter)
+        Assert.True(active.UnknownReportParameter And active.InvalidParameterValue)
 
         Client.ChangeSubscriptionOwner(Nothing, id, "bob")
         Dim items As Subscription() = Nothing
@@ -61,6 +61,10 @@ Public Class SubscriptionTests
         Dim items As Subscription() = Nothing
         Client.ListSubscriptionsUsingDataSource(Nothing, "/Recipients", items)
         Assert.True(items.Single().IsDataDriven)
+        Assert.False(active.SharedDataSourceRemoved)
+        Client.DeleteItem(Nothing, "/Recipients")
+        Client.GetDataDrivenSubscriptionProperties(Nothing, id, owner, settings, keptPlan, description, active, status, eventType, matchData, parameters)
+        Assert.True(active.SharedDataSourceRemoved)
     End Sub
 
     <Fact>

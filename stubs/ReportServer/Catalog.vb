@@ -173,7 +173,8 @@ Partial Public Class ReportServer
         Dim folder = FindOfType(Str(request, "Folder"), "Folder")
         Dim conditions = List(request, "SearchConditions").ToList()
         Dim any = Str(request, "BooleanOperator") = "Or"
-        Return E("Items", Below(folder.Path).Where(Function(i)
+        Dim recursive = Not List(request, "SearchOptions").Any(Function(o) Str(o, "Name") = "Recursive" AndAlso String.Equals(Str(o, "Value"), "False", StringComparison.OrdinalIgnoreCase))
+        Return E("Items", Below(folder.Path).Where(Function(i) recursive OrElse String.Equals(ParentOf(i.Path), folder.Path, StringComparison.OrdinalIgnoreCase)).Where(Function(i)
                                                       Dim results = conditions.Select(Function(c) Matches(PropertyValue(i, Str(c, "Name")), Str(c, "Condition"), List(c, "Values").Select(Function(x) x.Value).ToArray()))
                                                       Return If(any, results.Any(Function(r) r), results.All(Function(r) r))
                                                   End Function).Select(Function(i) CatalogItem(i)))

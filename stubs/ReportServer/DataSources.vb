@@ -8,7 +8,13 @@ Partial Public Class ReportServer
     End Function
 
     Public Function GetDataSourceContents(request As XElement) As Object
-        Return Renamed(FindOfType(Str(request, "DataSource"), "DataSource").DataSourceDefinition, "Definition")
+        Return WithoutPassword(Renamed(FindOfType(Str(request, "DataSource"), "DataSource").DataSourceDefinition, "Definition"))
+    End Function
+
+    ' A copy that goes back to the client: a stored password is write-only and is left out.
+    Private Shared Function WithoutPassword(copy As XElement) As XElement
+        copy?.Descendants().Where(Function(x) x.Name.LocalName = "Password").Remove()
+        Return copy
     End Function
 
     Public Function SetDataSourceContents(request As XElement) As Object
@@ -67,7 +73,7 @@ Partial Public Class ReportServer
         Return E("DataSources", Find(Str(request, "ItemPath")).DataSources.Select(Function(d)
                                                                                      Dim valid As Boolean
                                                                                      Referenced(d, valid)
-                                                                                     Return If(valid, Renamed(d, "DataSource"), E("DataSource", E("InvalidDataSourceReference"), E("Name", Str(d, "Name"))))
+                                                                                     Return If(valid, WithoutPassword(Renamed(d, "DataSource")), E("DataSource", E("InvalidDataSourceReference"), E("Name", Str(d, "Name"))))
                                                                                  End Function))
     End Function
 
@@ -113,13 +119,15 @@ Partial Public Class ReportServer
     Public Function PrepareQuery(request As XElement) As Object
         Dim dataSet = Renamed(Arg(request, "DataSet"), "DataSettings")
         If dataSet Is Nothing Then Throw New SoapFault("No data set was given.")
+        Dim reference = Arg(If(Arg(request, "DataSource"), E("None")), "DataSourceReference")
+        If reference IsNot Nothing Then FindOfType(Str(reference, "Reference"), "DataSource")
         Dim command = If(Str(If(Arg(dataSet, "Query"), dataSet), "CommandText"), "")
         Dim changed = Not List(dataSet, "Fields").Any()
         If changed Then
             Dim columns = Regex.Match(command, "^\s*SELECT\s+(.+?)\s+FROM\s", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             changed = columns.Success
             If changed Then
-                Dim fields = E("Fields", columns.Groups(1).Value.Split(","c).Select(Function(c) Regex.Split(c.Trim(), "\s+AS\s+", RegexOptions.IgnoreCase)).
+                Dim fields = E("Fields", Regex.Matches(columns.Groups(1).Value, "(?:[^,()]|\((?<open>)|\)(?<-open>)|(?(open),|(?!)))+").Cast(Of Match)().Select(Function(m) m.Value).Select(Function(c) Regex.Split(c.Trim(), "\s+AS\s+", RegexOptions.IgnoreCase)).
                     Select(Function(parts) E("Field", E("Alias", parts.Last().Trim()), E("Name", parts.First().Trim()))))
                 If Arg(dataSet, "Fields") IsNot Nothing Then Arg(dataSet, "Fields").ReplaceWith(fields) Else dataSet.Add(fields)
             End If

@@ -38,13 +38,16 @@ Partial Public Class ReportServer
     End Function
 
     ' For the parameter values given to an item: whether a declared parameter with no default gets
-    ' no value, and whether a value names a parameter the item does not declare.
+    ' no value, whether a value names a parameter the item does not declare, and whether a value
+    ' is not among the valid values its parameter declares.
     Private Function ParameterGaps(path As String, parameters As XElement) As Boolean()
         Dim report = Lookup(path)
         Dim declared = If(report Is Nothing, New List(Of XElement), DeclaredParameters(report))
         Dim given = If(parameters Is Nothing, New List(Of String), parameters.Elements().Select(Function(p) If(Str(p, "Name"), Str(p, "ParameterName"))).ToList())
         Return {declared.Any(Function(p) Not given.Contains(Str(p, "Name")) AndAlso Not List(p, "DefaultValues").Any() AndAlso Not Bool(p, "Nullable")),
-                given.Any(Function(n) Not declared.Any(Function(p) Str(p, "Name") = n))}
+                given.Any(Function(n) Not declared.Any(Function(p) Str(p, "Name") = n)),
+                parameters IsNot Nothing AndAlso parameters.Elements().Where(Function(v) Arg(v, "Value") IsNot Nothing).Any(Function(v) declared.Any(Function(p) Str(p, "Name") = Str(v, "Name") AndAlso
+                    List(p, "ValidValues").Any() AndAlso Not List(p, "ValidValues").Any(Function(x) Str(x, "Value") = Str(v, "Value"))))}
     End Function
 
     Public Function GetItemParameters(request As XElement) As Object

@@ -178,7 +178,7 @@ Partial Public Class ReportServer
     Private Function PlanState(plan As CacheRefreshPlan) As XElement
         Dim target = Lookup(plan.ItemPath)
         Dim gaps = ParameterGaps(plan.ItemPath, plan.Parameters)
-        Return E("State", E("CachingNotEnabledOnItem", target Is Nothing OrElse Not target.Cached), E("InvalidParameterValue", False),
+        Return E("State", E("CachingNotEnabledOnItem", target Is Nothing OrElse Not target.Cached), E("InvalidParameterValue", gaps(2)),
             E("MissingParameterValue", gaps(0)), E("UnknownItemParameter", gaps(1)))
     End Function
 

@@ -123,8 +123,8 @@ Partial Public Class ReportServer
     Private Function EffectivePolicies(target As Item, ByRef inherited As Boolean) As List(Of XElement)
         inherited = False
         While target.Policies Is Nothing
-            inherited = True
             If target.Path = "/" Then Return New List(Of XElement) From {PolicyFor(ProcessUser, "Content Manager")}
+            inherited = True
             target = Items(ParentOf(target.Path))
         End While
         Return target.Policies

@@ -62,8 +62,10 @@ Partial Public Class ReportServer
     Private Function Active(s As Subscription) As XElement
         Dim gaps = ParameterGaps(s.Path, s.Parameters)
         Dim extension = Str(If(s.Settings, E("None")), "Extension")
-        Return E("Active", E("DeliveryExtensionRemoved", Not Extensions.Any(Function(x) x(0) = "Delivery" AndAlso x(1) = extension)),
-            E("MissingParameterValue", gaps(0)), E("UnknownReportParameter", gaps(1)))
+        Dim reference = If(s.Plan Is Nothing, Nothing, Arg(s.Plan, "DataSourceReference"))
+        Return E("Active", E("DeliveryExtensionRemoved", Not Extensions.Any(Function(x) x(0) = "Delivery" AndAlso x(1) = extension)), E("InvalidParameterValue", gaps(2)),
+            E("MissingParameterValue", gaps(0)), E("SharedDataSourceRemoved", reference IsNot Nothing AndAlso If(Lookup(Str(reference, "Reference"))?.TypeName, "") <> "DataSource"),
+            E("UnknownReportParameter", gaps(1)))
     End Function
 
     Public Function GetSubscriptionProperties(request As XElement) As Object
