@@ -381,6 +381,9 @@ Public Class ScheduleDefinition
 
     Public EndDate As Date
 
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public EndDateSpecified As Boolean
+
     <System.Xml.Serialization.XmlElementAttribute("DailyRecurrence", GetType(RSBulkMove.rs.DailyRecurrence)),  _
      System.Xml.Serialization.XmlElementAttribute("MonthlyDOWRecurrence", GetType(RSBulkMove.rs.MonthlyDOWRecurrence)),  _
      System.Xml.Serialization.XmlElementAttribute("MonthlyRecurrence", GetType(RSBulkMove.rs.MonthlyRecurrence)),  _

@@ -16,6 +16,12 @@ Public Class ScheduleTests
         Client.GetScheduleProperties(Nothing, id, schedule)
         Assert.Equal("Mondays Ready False " & Environment.UserName, String.Join(" ", schedule.Name, schedule.ScheduleStateName, schedule.ReferencesPresent, schedule.Creator))
         Assert.True(DirectCast(schedule.Definition.Item, WeeklyRecurrence).DaysOfWeek.Monday)
+        Assert.False(schedule.Definition.EndDateSpecified)
+        Dim ending As String = Nothing
+        Client.CreateSchedule(Nothing, "Until June", New ScheduleDefinition With {.StartDateTime = Weekly.StartDateTime, .Item = Weekly.Item, .EndDate = New Date(2026, 6, 30), .EndDateSpecified = True}, Nothing, ending)
+        Client.GetScheduleProperties(Nothing, ending, schedule)
+        Assert.Equal("True 2026-06-30", schedule.Definition.EndDateSpecified & " " & schedule.Definition.EndDate.ToString("yyyy-MM-dd"))
+        Client.DeleteSchedule(Nothing, ending)
 
         Client.SetExecutionOptions(Nothing, "/Orders", "Snapshot", New ScheduleReference With {.ScheduleID = id})
         Client.PauseSchedule(Nothing, id)

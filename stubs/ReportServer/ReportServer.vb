@@ -111,11 +111,6 @@ Partial Public Class ReportServer
         Return If(found Is Nothing, Enumerable.Empty(Of XElement)(), found.Elements())
     End Function
 
-    Private Shared Function TypeOfElement(element As XElement) As String
-        Dim type = CStr(element.Attribute(Xsi + "type"))
-        Return If(type Is Nothing, element.Name.LocalName, type.Substring(type.IndexOf(":"c) + 1))
-    End Function
-
     Private Shared Function NewID() As String
         Return Guid.NewGuid().ToString()
     End Function
