@@ -65,11 +65,11 @@ Public Class DataSourceTests
     <Fact>
     Public Sub PreparesAQuery()
         SharedSource("Sales")
-        Dim dataSet As New DataSetDefinition With {.Name = "Orders", .Query = New QueryDefinition With {.CommandText = "SELECT id, COALESCE(nick, name) AS label, total AS amount FROM orders WHERE region = @region AND year = @year OR region2 = @region"}}
+        Dim dataSet As New DataSetDefinition With {.Name = "Orders", .Query = New QueryDefinition With {.CommandText = "SELECT id, COALESCE(nick, name) AS label, total AS amount, CAST(placed AS date) AS day FROM orders WHERE region = @region AND year = @year OR region2 = @region"}}
         Dim settings As DataSetDefinition = Nothing, changed As Boolean, names As String() = Nothing
         Client.PrepareQuery(Nothing, New DataSource With {.Name = "main", .Item = New DataSourceReference With {.Reference = "/Sales"}}, dataSet, settings, changed, names)
         Assert.True(changed)
-        Assert.Equal({"id id", "COALESCE(nick, name) label", "total amount"}, settings.Fields.Select(Function(f) f.Name & " " & f.Alias))
+        Assert.Equal({"id id", "COALESCE(nick, name) label", "total amount", "CAST(placed AS date) day"}, settings.Fields.Select(Function(f) f.Name & " " & f.Alias))
         Assert.Equal({"@region", "@year"}, names)
         Assert.Equal("Orders", settings.Name)
 

@@ -127,7 +127,7 @@ Partial Public Class ReportServer
             Dim columns = Regex.Match(command, "^\s*SELECT\s+(.+?)\s+FROM\s", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
             changed = columns.Success
             If changed Then
-                Dim fields = E("Fields", Regex.Matches(columns.Groups(1).Value, "(?:[^,()]|\((?<open>)|\)(?<-open>)|(?(open),|(?!)))+").Cast(Of Match)().Select(Function(m) m.Value).Select(Function(c) Regex.Split(c.Trim(), "\s+AS\s+", RegexOptions.IgnoreCase)).
+                Dim fields = E("Fields", Regex.Matches(columns.Groups(1).Value, "(?:[^,()]|\((?<open>)|\)(?<-open>)|(?(open),|(?!)))+").Cast(Of Match)().Select(Function(m) m.Value).Select(Function(c) Regex.Split(c.Trim(), "\s+AS\s+(?=[^()]*$)", RegexOptions.IgnoreCase)).
                     Select(Function(parts) E("Field", E("Alias", parts.Last().Trim()), E("Name", parts.First().Trim()))))
                 If Arg(dataSet, "Fields") IsNot Nothing Then Arg(dataSet, "Fields").ReplaceWith(fields) Else dataSet.Add(fields)
             End If
