@@ -46,6 +46,10 @@ Public Class ModelTests
         Dim reports As ModelDrillthroughReport() = Nothing
         Client.ListModelDrillthroughReports(Nothing, "/Shop", "E2", reports)
         Assert.Equal("/OrderDetail Detail", reports.Single().Path & " " & reports.Single().Type.ToString())
+        Publish("Report", "OrderDetail", "/")
+        Client.MoveItem(Nothing, "/OrderDetail", "/Shop Detail")
+        Client.ListModelDrillthroughReports(Nothing, "/Shop", "E2", reports)
+        Assert.Equal("/Shop Detail", reports.Single().Path)
     End Sub
 
     <Fact>

@@ -220,8 +220,8 @@ Partial Public Class ReportServer
         For Each p In Plans
             p.ItemPath = Rebased(p.ItemPath, old, target)
         Next
-        For Each reference In Items.Values.SelectMany(Function(i) i.DataSources).Concat(Subscriptions.Where(Function(s) s.Plan IsNot Nothing).Select(Function(s) s.Plan)).
-                SelectMany(Function(x) x.Descendants()).Where(Function(x) x.Name.LocalName = "Reference" AndAlso x.Parent.Name.LocalName = "DataSourceReference").ToList()
+        For Each reference In Items.Values.SelectMany(Function(i) i.DataSources.Concat(i.DrillthroughReports.Values.Where(Function(r) r IsNot Nothing))).Concat(Subscriptions.Where(Function(s) s.Plan IsNot Nothing).Select(Function(s) s.Plan)).
+                SelectMany(Function(x) x.Descendants()).Where(Function(x) x.Name.LocalName = "Reference" AndAlso x.Parent.Name.LocalName = "DataSourceReference" OrElse x.Name.LocalName = "Path" AndAlso x.Parent.Name.LocalName = "ModelDrillthroughReport").ToList()
             reference.Value = Rebased(reference.Value, old, target)
         Next
         Touch(source)
