@@ -21,6 +21,7 @@ Public Class CatalogTests
         Dim info As CatalogItem = Nothing
         Client.CreateCatalogItem(Nothing, "Report", "Orders", "/Sales", True, Text.Encoding.UTF8.GetBytes("<Report/>"), Nothing, info, warnings)
         Assert.Equal(9, info.Size)
+        Assert.Equal(report.ID & " second", info.ID & " " & info.Description)
     End Sub
 
     <Fact>

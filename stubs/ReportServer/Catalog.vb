@@ -73,7 +73,9 @@ Partial Public Class ReportServer
         Dim path = If(parent = "/", "/" & name, parent & "/" & name)
         Dim existing = Lookup(path)
         If existing IsNot Nothing AndAlso (Not overwrite OrElse existing.TypeName <> type) Then Throw New SoapFault("An item '" & path & "' already exists.")
-        Dim added As New Item With {.Path = path, .TypeName = type, .Definition = definition, .CreatedBy = CurrentUser, .ModifiedBy = CurrentUser}
+        Dim added = If(existing, New Item With {.Path = path, .TypeName = type, .CreatedBy = CurrentUser})
+        added.Definition = definition
+        Touch(added)
         Keep(added, properties)
         Items(path) = added
         Return added
