@@ -26,8 +26,12 @@ Public Class SecurityTests
         Assert.Contains(roles, Function(r) r.Name = "Reader")
         Client.ListRoles(Nothing, "System", Nothing, roles)
         Assert.DoesNotContain(roles, Function(r) r.Name = "Reader")
+        Client.SetPolicies(Nothing, "/", {Grant(Environment.UserName, "Reader")})
         Client.DeleteRole(Nothing, "Reader")
         Assert.Contains("cannot be found", Fault(Sub() Client.GetRoleProperties(Nothing, "Reader", Nothing, ids, description)))
+        Dim permissions As String() = Nothing
+        Client.GetPermissions(Nothing, "/", permissions)
+        Assert.Empty(permissions)
     End Sub
 
     <Fact>

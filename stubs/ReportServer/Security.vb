@@ -130,10 +130,10 @@ Partial Public Class ReportServer
         Return target.Policies
     End Function
 
-    ' The task names the policies grant the current user.
+    ' The task names the policies grant the current user; a role deleted since grants nothing.
     Private Function Permissions(policies As IEnumerable(Of XElement)) As XElement
         Dim granted = policies.Where(Function(p) String.Equals(Str(p, "GroupUserName"), CurrentUser, StringComparison.OrdinalIgnoreCase)).
-            SelectMany(Function(p) List(p, "Roles")).SelectMany(Function(r) FindRole(Str(r, "Name")).Tasks).ToList()
+            SelectMany(Function(p) List(p, "Roles")).SelectMany(Function(r) Roles.Where(Function(x) String.Equals(x.Name, Str(r, "Name"), StringComparison.OrdinalIgnoreCase)).SelectMany(Function(x) x.Tasks)).ToList()
         Return Strings("Permissions", Enumerable.Range(0, TaskList.Length).Where(Function(i) granted.Contains(TaskID(i))).Select(Function(i) TaskList(i)(0)))
     End Function
 
