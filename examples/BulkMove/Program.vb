@@ -8,12 +8,14 @@ Module Program
         End If
         Dim source = args(0), target = args(1)
         Dim client As New ReportingService2010SoapClient("ReportingService2010Soap")
-        Dim info As CatalogItem = Nothing, warnings As Warning() = Nothing, items As CatalogItem() = Nothing
-        client.CreateFolder(Nothing, IO.Path.GetFileName(source), ParentOf(source), Nothing, info)
+        Dim info As CatalogItem = Nothing, warnings As Warning() = Nothing, items As CatalogItem() = Nothing, type As String = Nothing
+        client.GetItemType(Nothing, source, type)
+        If type = "Unknown" Then client.CreateFolder(Nothing, IO.Path.GetFileName(source), ParentOf(source), Nothing, info)
         For Each file In args.Skip(2)
             client.CreateCatalogItem(Nothing, "Report", IO.Path.GetFileNameWithoutExtension(file), source, True, IO.File.ReadAllBytes(file), Nothing, info, warnings)
         Next
-        client.CreateFolder(Nothing, IO.Path.GetFileName(target), ParentOf(target), Nothing, info)
+        client.GetItemType(Nothing, target, type)
+        If type = "Unknown" Then client.CreateFolder(Nothing, IO.Path.GetFileName(target), ParentOf(target), Nothing, info)
         client.ListChildren(Nothing, source, False, items)
         For Each item In items
             client.MoveItem(Nothing, item.Path, target & "/" & item.Name)
