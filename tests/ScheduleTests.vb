@@ -151,6 +151,10 @@ Public Class ScheduleTests
         Client.ListSubscriptions(Nothing, "/Orders", items)
         Assert.NotEqual("New Subscription", items.Single(Function(s) s.SubscriptionID = id).Status)
         Assert.Equal("New Subscription", items.Single(Function(s) s.SubscriptionID = other).Status)
+        Client.CreateSubscription(Nothing, "/Orders", mail, "timed", "TimedSubscription", "<ScheduleDefinition />", Nothing, id)
+        Client.FireEvent(Nothing, "TimedSubscription", id, Nothing)
+        Client.ListSubscriptions(Nothing, "/Orders", items)
+        Assert.NotEqual("New Subscription", items.Single(Function(s) s.SubscriptionID = id).Status)
     End Sub
 
     <Fact>

@@ -1,6 +1,6 @@
 ' Stand-in report server (not a report server): shared schedules, execution and cache options, cache refresh plans, report history, events and
 ' jobs. The stand-in runs no schedule and renders nothing: it keeps the settings, and FireEvent
-' marks what matches as run and lists a job for it.
+' marks what matches as run and lists a job for it (a TimedSubscription event also matches the subscription of that ID).
 Public Class SharedSchedule
     Public ID As String = Guid.NewGuid().ToString()
     Public Name, Creator As String
@@ -254,7 +254,7 @@ Partial Public Class ReportServer
         Dim type = Str(request, "EventType"), data = Str(request, "EventData")
         If Not EventTypes.Contains(type) Then Throw New SoapFault("The event type '" & type & "' is not known.")
         Dim status = "Run by event " & type
-        For Each s In Subscriptions.Where(Function(x) x.EventType = type AndAlso x.MatchData = data)
+        For Each s In Subscriptions.Where(Function(x) x.EventType = type AndAlso (x.MatchData = data OrElse type = "TimedSubscription" AndAlso x.ID = data))
             s.LastExecuted = Now
             s.Status = status
             Jobs.Add(New Job With {.Name = If(s.Description, s.ID), .Path = s.Path, .Description = "Subscription " & s.ID, .User = s.Owner, .Action = "Render"})
