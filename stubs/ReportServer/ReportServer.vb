@@ -60,8 +60,13 @@ Partial Public Class ReportServer
             context.Response.StatusCode = status
             context.Response.ContentType = "text/xml; charset=utf-8"
             context.Response.ContentLength64 = bytes.Length
-            context.Response.OutputStream.Write(bytes, 0, bytes.Length)
-            context.Response.Close()
+            Try
+                context.Response.OutputStream.Write(bytes, 0, bytes.Length)
+                context.Response.Close()
+            Catch ex As Exception When TypeOf ex Is IO.IOException OrElse TypeOf ex Is HttpListenerException
+                ' The client went away before its answer: drop the connection and serve the next request.
+                context.Response.Abort()
+            End Try
         End While
     End Sub
 
