@@ -862,6 +862,9 @@ Public Class ItemParameter
 
     Public PromptUser As Boolean
 
+    <System.Xml.Serialization.XmlIgnoreAttribute()>  _
+    Public PromptUserSpecified As Boolean
+
     Public QueryParameter As Boolean
 
     Public ValidValues() As RSBulkMove.rs.ValidValue

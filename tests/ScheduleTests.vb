@@ -127,6 +127,9 @@ Public Class ScheduleTests
         Client.SetItemParameters(Nothing, "/Orders", {region})
         Client.GetItemParameters(Nothing, "/Orders", Nothing, True, Nothing, Nothing, parameters)
         Assert.Equal("Which region? South HasValidValue", String.Join(" ", parameters.Single().Prompt, parameters.Single().DefaultValues.Single(), parameters.Single().ParameterStateName))
+        Client.SetItemParameters(Nothing, "/Orders", {New ItemParameter With {.Name = "Region", .DefaultValues = {"North"}}})
+        Client.GetItemParameters(Nothing, "/Orders", Nothing, False, Nothing, Nothing, parameters)
+        Assert.Equal("North True", parameters.Single().DefaultValues.Single() & " " & parameters.Single().PromptUser)
         Assert.Contains("no parameter named", Fault(Sub() Client.SetItemParameters(Nothing, "/Orders", {New ItemParameter With {.Name = "Year"}})))
 
         Dim types As String() = Nothing, states As String() = Nothing
